@@ -2,7 +2,7 @@
    had here. Built with gcc into a native library named SACOMSW4.DLL, which Mono loads for the Declare
    lines of src/SACOMSW4.vb. Device ID n is connected while a file named n exists in the folder that
    SACOMSW4_DEVICES names (the current folder where it is unset); the file holds the 4 coil states,
-   one byte a channel, channels 0 to 3: 0 off, 1 on. Each function returns 0 for success. */
+   one byte a channel, channels 0 to 3: 0 off, 1 on. Open, Out and In return 0 for success, 1 for failure. */
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
