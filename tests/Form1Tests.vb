@@ -56,7 +56,7 @@ Public Class Form1Tests
         Return {form.CoilStatus_0.Text, form.CoilStatus_1.Text, form.CoilStatus_2.Text, form.CoilStatus_3.Text}
     End Function
 
-    ' Clicks the buttons of Ch1 to Ch4 in turn; after each, the device holds coil at that channel alone.
+    ' Clicks the buttons of Ch1 to Ch4 in turn; after each, that channel's byte holds coil and no other byte changed.
     Private Sub ClickEach(buttons As Button(), coil As Byte)
         Dim expected = File.ReadAllBytes(Device0)
         For ch = 0 To 3
