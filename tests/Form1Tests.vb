@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Runs Form1 as the program does, against the stand-in device of stubs/: the README's test command puts
 ' it on LD_LIBRARY_PATH, and each test keeps the file of device 0 in a folder of its own.
 Public Class Form1Tests
